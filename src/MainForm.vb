@@ -73,7 +73,7 @@ Public Class MainForm
 
     End Sub
 
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCurr2.SelectedIndexChanged
+    Private Sub txtCurr2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCurr2.SelectedIndexChanged
 
     End Sub
 End Class
