@@ -10,11 +10,7 @@ Public Class LoginTests
                 AnswerNext(Sub(dialog)
                                login = DirectCast(dialog, LoginForm)
                                For Each blank In {({"", "secret"}), ({"alice", ""})}
-                                   AnswerNext(Sub(message)
-                                                  refusals += 1
-                                                  Press(message, "OK")
-                                              End Sub)
-                                   SubmitLogin(login, blank(0), blank(1))
+                                   refusals += MessagesShownBy(Sub() SubmitLogin(login, blank(0), blank(1)))
                                    stayedOpen = stayedOpen AndAlso login.Visible AndAlso Not login.loggedIn
                                Next
                                SubmitLogin(login, "alice", "secret")

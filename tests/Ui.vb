@@ -68,14 +68,19 @@ Module Ui
         Return main
     End Function
 
-    ' Books what the new-trade panel holds and answers "Trade was booked"; returns how many messages showed.
-    Function Book(ByVal main As MainForm) As Integer
+    ' Does what the step does, answering with OK the message it shows; returns how many messages showed.
+    Function MessagesShownBy(ByVal stepTaken As Action) As Integer
         Dim messages = 0
         AnswerNext(Sub(message)
                        messages += 1
                        Press(message, "OK")
                    End Sub)
-        main.btnBook.PerformClick()
+        stepTaken()
         Return messages
+    End Function
+
+    ' Books what the new-trade panel holds and answers "Trade was booked".
+    Function Book(ByVal main As MainForm) As Integer
+        Return MessagesShownBy(Sub() main.btnBook.PerformClick())
     End Function
 End Module
